@@ -1,0 +1,10 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FormRptFichaInfWeek
+    Inherits System.Windows.Forms.Form
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
+    Friend WithEvents crFichaInfWeek1 As WindowsApplication1.crFichaInfWeek
+End Class

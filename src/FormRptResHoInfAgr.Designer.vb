@@ -1,0 +1,10 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FormRptResHoInfAgr
+    Inherits System.Windows.Forms.Form
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
+    Friend WithEvents crResHoInfAgr1 As WindowsApplication1.crResHoInfAgr
+End Class

@@ -1,0 +1,179 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class formConceptos
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents MenuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GrabarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CerrarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnGrabar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents panelDatos As System.Windows.Forms.Panel
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbSalir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLNormales As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULNormales As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoNormales As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaNormales As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDNormales As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblX As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblIDPosibles As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLPosibles As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULPosibles As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoPosibles As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaPosibles As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDAusencia As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLAusencia As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULAusencia As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoAusencia As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaAusencia As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDAnticipada As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLAnticipada As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULAnticipada As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoAnticipada As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaAnticipada As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDTarde As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLTarde As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULTarde As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoTarde As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaTarde As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDPausaExceso As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLPausaExceso As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULPausaExceso As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoPausaExceso As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaPausaExceso As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDPausa As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLPausa As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULPausa As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoPausa As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaPausa As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDNocExtrasId5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLNocExtrasId5 As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULNocExtrasId5 As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoNocExtrasId5 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaNocExtrasId5 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDNocExtrasId4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLNocExtrasId4 As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULNocExtrasId4 As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoNocExtrasId4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaNocExtrasId4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDNocExtrasId3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLNocExtrasId3 As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULNocExtrasId3 As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoNocExtrasId3 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaNocExtrasId3 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDNocNormales As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLNocNormales As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULNocNormales As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoNocNormales As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaNocNormales As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDExtrasId5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLExtrasId5 As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULExtrasId5 As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoExtrasId5 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaExtrasId5 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDExtrasId4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLExtrasId4 As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULExtrasId4 As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoExtrasId4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaExtrasId4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDExtrasId3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLExtrasId3 As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULExtrasId3 As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoExtrasId3 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaExtrasId3 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoNocExtrasId5 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoNocExtrasId4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoNocExtrasId3 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoNocNormales As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoExtrasId5 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoExtrasId4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoExtrasId3 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoNormales As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtExpoPosibles As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoAusencia As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoAnticipada As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoTarde As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoPausaExceso As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoPausa As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoPremio As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoDFeriado As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEXpoDTrabajados As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoVAnticipada As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoVTarde As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoDAusencia As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExpoReales As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblIDPremio As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLPremio As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULPremio As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoPremio As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaPremio As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDDFeriado As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLDFeriado As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULDFeriado As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoDFeriado As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaDFeriado As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDDTrabajados As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLDTrabajados As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULDTrabajados As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoDTrabajados As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaDTrabajados As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDVAnticipada As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLVAnticipada As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULVAnticipada As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoVAnticipada As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaVAnticipada As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDVTarde As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLVTarde As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULVTarde As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoVTarde As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaVTarde As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDDAusencia As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLDAusencia As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULDAusencia As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoDAusencia As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaDAusencia As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDReales As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX21 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLReales As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULReales As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoReales As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaReales As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX22 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX23 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX24 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX25 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtExpoExtrasFeriado As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDExtrasFeriado As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLExtrasFeriado As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULExtrasFeriado As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoExtrasFeriado As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaExtrasFeriado As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtExportacionNocExtFeriado As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblIDNocExtFeriado As DevComponents.DotNetBar.LabelX
+    Friend WithEvents iiTOLNocExtFeriado As DevComponents.Editors.IntegerInput
+    Friend WithEvents iiULNocExtFeriado As DevComponents.Editors.IntegerInput
+    Friend WithEvents txtCodigoNocExtFeriado As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtEtiquetaNocExtFeriado As DevComponents.DotNetBar.Controls.TextBoxX
+End Class

@@ -1,0 +1,4 @@
+Imports System.Drawing.Drawing2D
+
+Partial Public Class formPersonas
+End Class

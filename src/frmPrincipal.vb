@@ -1,0 +1,8 @@
+Imports DevComponents.DotNetBar
+
+''' <summary>
+''' Its controls are declared in the designer partial of this class.
+''' </summary>
+Public Class frmPrincipal
+
+End Class
