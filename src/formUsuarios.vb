@@ -6,6 +6,13 @@ Public Class formUsuarios
     Private DTAux As DataTable
     Private _codigoUsuario As String
     Private _nuevoAcceso As Boolean
+    Private bdd As New mySql
+    Private bdd2 As New mySql
+    ' Lo ultimo que se eligio en cada grupo de permisos: True "Ver", False "ABM".
+    Private opRegistrosNuevo, opRegistradoresNuevo, opPersonasNuevo, opGruposNuevo, opJustificacionesNuevo As Boolean
+    Private opUsuariosNuevo, opContactosNuevo, opHorariosNuevo, opFeriadosNuevo, opCategoriasNuevo As Boolean
+    Private opComunicacionCfgVerNuevo, opCfgComunicacionAbmNuevo, opNovedadesVerNuevo As Boolean
+    Private opMMDFichadasNuevo, opMMDHorarioNuevo, opMMDJustificacionesNuevo, opMMDOtrosNuevo As Boolean
 
     Private Sub formUsuarios_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         frmPrincipal.listado = Nothing
@@ -62,8 +69,6 @@ Public Class formUsuarios
         Me.txtApellido.Enabled = False
         Me.txtLogin.Enabled = False
         Me.txtClave.Enabled = False
-        Me.cbBuscarPor.Enabled = False
-        Me.txtDato.Enabled = False
         Me.lvUsuarios.Items.Clear()
 
         'Bloquear registros(es).
@@ -204,6 +209,9 @@ Public Class formUsuarios
         _nuevoAcceso = True
     End Sub
     Private Sub ActivarPermisos()
+        For Each campo As Control In {txtNombre, txtApellido, txtLogin, txtClave}
+            campo.Enabled = True
+        Next
         'Activar registros(es).
         Me.opRegistrosVER.Enabled = True
         Me.opRegistrosABM.Enabled = True
@@ -585,10 +593,10 @@ Public Class formUsuarios
                         Dim bol As Boolean = True
 
                         'cargar usuario que puede ver los tipos de acceso.
-                        If bdd2.TUsuarios(puedever, puedewrite, Me.txtId.Text) Then
+                        If bdd2.TUsuarios(puedever, puedewrite, idAux) Then
                             Me.DTAux = Me.bdd2.DTSql
                             For Each FilaTabla As DataRow In Me.DTAux.Rows
-                                bol = bdd2.DealerUsuarios(frmPrincipal._logCodigoUsuario, Me.txtId.Text, puedever, puedewrite, FilaTabla(0), frmPrincipal._userLogNum)
+                                bol = bdd2.DealerUsuarios(frmPrincipal._logCodigoUsuario, idAux, puedever, puedewrite, FilaTabla(0), frmPrincipal._userLogNum)
                             Next
                         End If
 
@@ -1314,7 +1322,7 @@ Public Class formUsuarios
             dt = DSQLAux.DTSql
 
             Me.txtLogin.Text = dt.Rows(0)("login")
-            Me.txtClave.Text = dt.Rows(0)("pass")
+            Me.txtClave.Text = New TripleDES(EncrDesencrKey).decrypt(dt.Rows(0)("pass"), "XXXXXXXX")
 
             ' ''***EDITAR PERMISOS DE UN USUARIO*****
             'Primero se desactivan todos.
@@ -1864,6 +1872,53 @@ Public Class formUsuarios
 
     Private Sub opCategoriasVer_Click(sender As Object, e As EventArgs) Handles opCategoriasVer.Click
         Me.opCategoriasNuevo = True
+    End Sub
+
+    ' Cada grupo de permisos queda sin eleccion para el usuario siguiente.
+    Private Sub ReiniciarGrupo(ByRef eleccion As Boolean, ver As RadioButton, abm As RadioButton)
+        eleccion = False
+        ver.Checked = False
+        abm.Checked = False
+    End Sub
+
+    Private Sub opRegistros_nuevo()
+        ReiniciarGrupo(opRegistrosNuevo, opRegistrosVER, opRegistrosABM)
+    End Sub
+
+    Private Sub opRegistrador_nuevo()
+        ReiniciarGrupo(opRegistradoresNuevo, opRegistradoresVer, opRegistradoresAbm)
+    End Sub
+
+    Private Sub opPersonal_nuevo()
+        ReiniciarGrupo(opPersonasNuevo, opPersonasVer, opPersonasAbm)
+    End Sub
+
+    Private Sub opGrupos_nuevo()
+        ReiniciarGrupo(opGruposNuevo, opGruposVer, opGruposAbm)
+    End Sub
+
+    Private Sub opJustificaciones_nueva()
+        ReiniciarGrupo(opJustificacionesNuevo, opJustificacionesVer, opJustificacionesAbm)
+    End Sub
+
+    Private Sub opNovedades_nueva()
+        ReiniciarGrupo(opNovedadesVerNuevo, opNovedadesVer, opNovedadesAbm)
+    End Sub
+
+    Private Sub opMMDFichada_nueva()
+        ReiniciarGrupo(opMMDFichadasNuevo, opMMDFichadasVer, opMMDFichadasAbm)
+    End Sub
+
+    Private Sub opMMDHorario_nuevo()
+        ReiniciarGrupo(opMMDHorarioNuevo, opMMDHorarioVer, opMMDHorarioAbm)
+    End Sub
+
+    Private Sub opMMDJustificacion_nueva()
+        ReiniciarGrupo(opMMDJustificacionesNuevo, opMMDJustificacionesVer, opMMDJustificacionesAbm)
+    End Sub
+
+    Private Sub opMMDOtros_nuevo()
+        ReiniciarGrupo(opMMDOtrosNuevo, opMMDOtrosVer, opMMDOtrosAbm)
     End Sub
 
 

@@ -5,6 +5,173 @@ Partial Class frmPrincipal
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.explorerBar1 = New DevComponents.DotNetBar.ExplorerBar()
+        Me.ebgSIS = New DevComponents.DotNetBar.ExplorerBarGroupItem()
+        Me.btnSistemaUsuarios = New DevComponents.DotNetBar.ButtonItem()
+        Me.ebgCOM = New DevComponents.DotNetBar.ExplorerBarGroupItem()
+        Me.btnComunicacionRelojes = New DevComponents.DotNetBar.ButtonItem()
+        Me.panelLogin = New System.Windows.Forms.Panel()
+        Me.LabelX8 = New DevComponents.DotNetBar.LabelX()
+        Me.LabelX9 = New DevComponents.DotNetBar.LabelX()
+        Me.txtUsuario = New DevComponents.DotNetBar.Controls.TextBoxX()
+        Me.LabelX10 = New DevComponents.DotNetBar.LabelX()
+        Me.txtClave = New DevComponents.DotNetBar.Controls.TextBoxX()
+        Me.btnLogin = New DevComponents.DotNetBar.ButtonX()
+        Me.lblUsuario = New DevComponents.DotNetBar.LabelX()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.explorerBar1.SuspendLayout()
+        Me.ebgSIS.SuspendLayout()
+        Me.ebgCOM.SuspendLayout()
+        Me.panelLogin.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'explorerBar1
+        '
+        Me.explorerBar1.Controls.Add(Me.ebgSIS)
+        Me.explorerBar1.Controls.Add(Me.ebgCOM)
+        Me.explorerBar1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.explorerBar1.Enabled = False
+        Me.explorerBar1.Location = New System.Drawing.Point(0, 0)
+        Me.explorerBar1.Name = "explorerBar1"
+        Me.explorerBar1.Size = New System.Drawing.Size(200, 518)
+        Me.explorerBar1.TabIndex = 0
+        '
+        'ebgSIS
+        '
+        Me.ebgSIS.Controls.Add(Me.btnSistemaUsuarios)
+        Me.ebgSIS.Name = "ebgSIS"
+        Me.ebgSIS.Size = New System.Drawing.Size(185, 60)
+        Me.ebgSIS.TabIndex = 0
+        Me.ebgSIS.Text = "Sistema"
+        '
+        'btnSistemaUsuarios
+        '
+        Me.btnSistemaUsuarios.Location = New System.Drawing.Point(10, 22)
+        Me.btnSistemaUsuarios.Name = "btnSistemaUsuarios"
+        Me.btnSistemaUsuarios.Size = New System.Drawing.Size(165, 28)
+        Me.btnSistemaUsuarios.TabIndex = 0
+        Me.btnSistemaUsuarios.Text = "Usuarios"
+        '
+        'ebgCOM
+        '
+        Me.ebgCOM.Controls.Add(Me.btnComunicacionRelojes)
+        Me.ebgCOM.Name = "ebgCOM"
+        Me.ebgCOM.Size = New System.Drawing.Size(185, 60)
+        Me.ebgCOM.TabIndex = 1
+        Me.ebgCOM.Text = "Comunicacion"
+        '
+        'btnComunicacionRelojes
+        '
+        Me.btnComunicacionRelojes.Location = New System.Drawing.Point(10, 22)
+        Me.btnComunicacionRelojes.Name = "btnComunicacionRelojes"
+        Me.btnComunicacionRelojes.Size = New System.Drawing.Size(165, 28)
+        Me.btnComunicacionRelojes.TabIndex = 0
+        Me.btnComunicacionRelojes.Text = "Registradores"
+        '
+        'panelLogin
+        '
+        Me.panelLogin.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.panelLogin.Controls.Add(Me.LabelX8)
+        Me.panelLogin.Controls.Add(Me.LabelX9)
+        Me.panelLogin.Controls.Add(Me.txtUsuario)
+        Me.panelLogin.Controls.Add(Me.LabelX10)
+        Me.panelLogin.Controls.Add(Me.txtClave)
+        Me.panelLogin.Controls.Add(Me.btnLogin)
+        Me.panelLogin.Location = New System.Drawing.Point(330, 150)
+        Me.panelLogin.Name = "panelLogin"
+        Me.panelLogin.Size = New System.Drawing.Size(320, 170)
+        Me.panelLogin.TabIndex = 1
+        '
+        'LabelX8
+        '
+        Me.LabelX8.Location = New System.Drawing.Point(15, 12)
+        Me.LabelX8.Name = "LabelX8"
+        Me.LabelX8.Size = New System.Drawing.Size(285, 23)
+        Me.LabelX8.TabIndex = 0
+        Me.LabelX8.Text = "Ingreso al sistema"
+        '
+        'LabelX9
+        '
+        Me.LabelX9.Location = New System.Drawing.Point(15, 50)
+        Me.LabelX9.Name = "LabelX9"
+        Me.LabelX9.Size = New System.Drawing.Size(80, 23)
+        Me.LabelX9.TabIndex = 1
+        Me.LabelX9.Text = "Usuario"
+        '
+        'txtUsuario
+        '
+        Me.txtUsuario.Location = New System.Drawing.Point(100, 50)
+        Me.txtUsuario.Name = "txtUsuario"
+        Me.txtUsuario.Size = New System.Drawing.Size(200, 20)
+        Me.txtUsuario.TabIndex = 2
+        '
+        'LabelX10
+        '
+        Me.LabelX10.Location = New System.Drawing.Point(15, 85)
+        Me.LabelX10.Name = "LabelX10"
+        Me.LabelX10.Size = New System.Drawing.Size(80, 23)
+        Me.LabelX10.TabIndex = 3
+        Me.LabelX10.Text = "Clave"
+        '
+        'txtClave
+        '
+        Me.txtClave.Location = New System.Drawing.Point(100, 85)
+        Me.txtClave.Name = "txtClave"
+        Me.txtClave.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.txtClave.Size = New System.Drawing.Size(200, 20)
+        Me.txtClave.TabIndex = 4
+        '
+        'btnLogin
+        '
+        Me.btnLogin.Location = New System.Drawing.Point(200, 122)
+        Me.btnLogin.Name = "btnLogin"
+        Me.btnLogin.Size = New System.Drawing.Size(100, 28)
+        Me.btnLogin.TabIndex = 5
+        Me.btnLogin.Text = "Ingresar"
+        '
+        'lblUsuario
+        '
+        Me.lblUsuario.Location = New System.Drawing.Point(560, 8)
+        Me.lblUsuario.Name = "lblUsuario"
+        Me.lblUsuario.Size = New System.Drawing.Size(220, 23)
+        Me.lblUsuario.TabIndex = 2
+        Me.lblUsuario.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Label1
+        '
+        Me.Label1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Label1.Location = New System.Drawing.Point(200, 495)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(584, 23)
+        Me.Label1.TabIndex = 3
+        '
+        'frmPrincipal
+        '
+        Me.AcceptButton = Me.btnLogin
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(784, 518)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblUsuario)
+        Me.Controls.Add(Me.panelLogin)
+        Me.Controls.Add(Me.explorerBar1)
+        Me.Name = "frmPrincipal"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Asistencia"
+        Me.explorerBar1.ResumeLayout(False)
+        Me.ebgSIS.ResumeLayout(False)
+        Me.ebgCOM.ResumeLayout(False)
+        Me.panelLogin.ResumeLayout(False)
+        Me.panelLogin.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents panelComunicacionCFG As System.Windows.Forms.Panel
     Friend WithEvents Panel5 As System.Windows.Forms.Panel

@@ -107,6 +107,15 @@ Public Class frmRegistradores
     ''' </summary>
     Private Sub Deshabilita()
         panelDatos.Enabled = False
+        Call HabilitaGrabar(False)
+    End Sub
+
+    ''' <summary>
+    ''' Grabar y cancelar solo se pueden usar mientras se editan los datos.
+    ''' </summary>
+    Private Sub HabilitaGrabar(habilitado As Boolean)
+        ControlBoton(btnGrabar, "Grabar los cambios ", tsmGrabar, cmGrabar, habilitado)
+        ControlBoton(btnCancelar, "Cancelar cambios ", tsmCancelar, cmCancelar, habilitado)
     End Sub
 
     ''' <summary>
@@ -115,6 +124,7 @@ Public Class frmRegistradores
     ''' </summary>
     Private Sub Edicion()
         panelDatos.Enabled = True
+        Call HabilitaGrabar(True)
         txtDescripcion.Focus()
         zFilaEditada = -1
         ' Clearing the selection keeps SelectedItems(0) from pointing at a row chosen earlier.
@@ -132,6 +142,7 @@ Public Class frmRegistradores
         Call EnfocaTexto(txtDescripcion)
         ' A new record has no list row yet, so the index is reset.
         zIndice = 0
+        zOperacion = enum_tipo_operacion.tOPERACION_Novedad
     End Sub
 
     Private Sub btnGrabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGrabar.Click, tsmGrabar.Click, cmGrabar.Click
@@ -227,7 +238,7 @@ Public Class frmRegistradores
             Exit Sub
         End If
 
-        Dim Reg As New BaseDatos.TReg_Registrador
+        Dim Reg As BaseDatos.TReg_Registrador = LeeDatos()
         Select Case zOperacion
             Case enum_tipo_operacion.tOPERACION_Novedad, enum_tipo_operacion.tOPERACION_Clonacion
                 ' New and clone both insert. The ID is read with GetMaxID afterwards, so it must
@@ -354,6 +365,17 @@ Public Class frmRegistradores
         txtArchivo.Text = reg.regArchivo
         chkActivo.Checked = reg.regActivo
     End Sub
+
+    ''' <summary>
+    ''' Lee los datos del formulario: el camino de vuelta de PintaDatos.
+    ''' </summary>
+    Private Function LeeDatos() As TReg_Registrador
+        Return New TReg_Registrador With {
+            .regID = Val(txtID.Text), .regDescripcion = txtDescripcion.Text, .regNumero = txtNumero.Text,
+            .regIP = txtIP.Text, .regTcp = Val(txtTCP.Text), .regClave = txtClave.Text, .regModelo = cbModelo.Text,
+            .regTipoCOM = cbTipoComunicacion.Text, .regPuertoCOM = cbSerie.Text, .regVelocidad = Val(cbVelocidad.Text),
+            .regArchivo = txtArchivo.Text, .regActivo = chkActivo.Checked}
+    End Function
 
     ''' <summary>
     ''' Carga la información del registrador seleccionado

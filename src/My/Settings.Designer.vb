@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Server=localhost;Database=asistencia;User ID=asistencia;Password=asistencia")>  _
+        Public ReadOnly Property ConexionBD() As String
+            Get
+                Return CType(Me("ConexionBD"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
