@@ -11,14 +11,14 @@ Public Class LoginTests
                        Assert.Equal("Administrador Sistema", p.lblUsuario.Text)
                        Assert.True(basGlobal.gPermitirBorrar)
 
-                       p.btnSistemaUsuarios.PerformClick()
+                       Pulsar(p.btnSistemaUsuarios)
                        Bombear()
                        Assert.IsType(Of formUsuarios)(p.listado)
                        Assert.Equal("Cargando USUARIOS", p.Label1.Text)
                        p.listado.Close()
                        Assert.Null(p.listado)
 
-                       p.btnComunicacionRelojes.PerformClick()
+                       Pulsar(p.btnComunicacionRelojes)
                        Bombear()
                        Assert.IsType(Of frmRegistradores)(p.listado)
                        Assert.True(p.listado.Visible)
@@ -32,11 +32,11 @@ Public Class LoginTests
                        p.Show()
                        p.txtUsuario.Text = "admin"
                        p.txtClave.Text = "otra"
-                       Dim textos = Responder(Sub() p.btnLogin.PerformClick(), "OK")
+                       Dim textos = Responder(Sub() Pulsar(p.btnLogin), "OK")
                        Assert.Equal("Usuario o clave incorrectos.", textos(0))
 
                        p.txtUsuario.Text = ""
-                       textos = Responder(Sub() p.btnLogin.PerformClick(), "OK")
+                       textos = Responder(Sub() Pulsar(p.btnLogin), "OK")
                        Assert.Equal("Introduzca el usuario y la clave.", textos(0))
                        Assert.True(p.panelLogin.Visible)
                        Assert.False(p.explorerBar1.Enabled)
