@@ -86,8 +86,7 @@ Public Class frmRegistradores
 
         ControlBoton(btnSalir, "Cerrar ventana ")
         ' Save and cancel start disabled.
-        ControlBoton(btnGrabar, "Grabar los cambios ", tsmGrabar, cmGrabar, False)
-        ControlBoton(btnCancelar, "Cancelar cambios ", tsmCancelar, cmCancelar, False)
+        Call HabilitaGrabar(False)
 
 
         ' -1 means no row is being edited.
