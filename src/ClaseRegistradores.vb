@@ -11,6 +11,7 @@ Public Class ClaseRegistradores
     End Class
 
     Private Const Campos As String = "descripcion, numero, ip, tcp, clave, modelo, tipo_com, puerto_com, velocidad, archivo, activo"
+    Private Const Lectura As String = "SELECT id, " & Campos & " FROM registradores WHERE "
 
     Private Shared Function Valores(reg As TReg_Registrador) As Object()
         Return {reg.regDescripcion, reg.regNumero, reg.regIP, reg.regTcp, reg.regClave, reg.regModelo,
@@ -38,7 +39,7 @@ Public Class ClaseRegistradores
     Public Shared Function BuscaRegistradores(campo As String, texto As String) As List(Of DatosRegistradores)
         Dim columna As String = If(campo = "Numero", "numero", "descripcion")
         Dim lista As New List(Of DatosRegistradores)
-        For Each fila As DataRow In Consulta("SELECT id, " & Campos & " FROM registradores WHERE " & columna &
+        For Each fila As DataRow In Consulta(Lectura & columna &
                                              " LIKE CONCAT('%', @p0, '%') ORDER BY id", texto).Rows
             Dim dat As New DatosRegistradores
             Lee(fila, dat)
@@ -60,7 +61,7 @@ Public Class ClaseRegistradores
     ''' Completa reg con los datos guardados bajo su regID.
     ''' </summary>
     Public Shared Sub Buscar(reg As TReg_Registrador)
-        Lee(Consulta("SELECT id, " & Campos & " FROM registradores WHERE id = @p0", reg.regID).Rows(0), reg)
+        Lee(Consulta(Lectura & "id = @p0", reg.regID).Rows(0), reg)
     End Sub
 
     Public Shared Sub Eliminar(id As Integer)
