@@ -49,7 +49,7 @@ CREATE TABLE IF NOT EXISTS registradores (
 
 INSERT IGNORE INTO procesos (id, descripcion) VALUES
     (1, 'Registros'), (2, 'Registradores'), (3, 'Personas'), (4, 'Grupos'), (5, 'Justificaciones'),
-    (6, 'Categorias'), (7, 'Horarios'), (8, 'Feriados'), (9, 'Usuarios'), (10, 'Comunicacion'),
+    (6, 'Categorias'), (7, 'Horarios'), (8, 'Feriados'), (9, 'Usuarios'), (10, 'Comunicacion'), (11, 'Asistencia'),
     (12, 'Novedades'), (13, 'Fichadas'), (14, 'Horario del empleado'),
     (15, 'Justificaciones del empleado'), (16, 'Otros campos');
 

@@ -116,6 +116,9 @@ Public Class formUsuarios
         'Bloquear otros campos de un empleado.
         Me.opMMDOtrosVer.Enabled = False
         Me.opMMDOtrosAbm.Enabled = False
+        'Bloquear CFG de asistencia.
+        Me.opAsistenciaCfgVer.Enabled = False
+        Me.opAsistenciaCfgAbm.Enabled = False
 
     End Sub
 
@@ -297,6 +300,10 @@ Public Class formUsuarios
         Me.opCfgComunicacionAbm.Checked = False
         Me.opAsistenciaCfgVer.Checked = False
         Me.opAsistenciaCfgAbm.Checked = False
+        Me.opComunicacionCfgVer.Enabled = False
+        Me.opCfgComunicacionAbm.Enabled = False
+        Me.opAsistenciaCfgVer.Enabled = False
+        Me.opAsistenciaCfgAbm.Enabled = False
         'Desactivar usuarios.
         Me.opUsuariosVer.Enabled = False
         Me.opUsuariosABM.Enabled = False
@@ -782,6 +789,21 @@ Public Class formUsuarios
                         ElseIf permisoActual = "2" Then
                             'Permiso a MODIFICAR comunicación.
                             bdd2.UTConfigComunicacion(accion, 0, 1, idAux)
+                        End If
+
+                        'CFG Asistencia
+                        permisoActual = permisos(9)
+
+                        'ACTUALIZAR PERMISOS PARA configuracion de asistencia.
+                        accion = "insertUTAsistencia"
+                        bdd2.UTConfigAsistencia(accion, puedever, puedewrite, idAux)
+
+                        If permisoActual = "1" Then
+                            'Permiso a ver asistencia.
+                            bdd2.UTConfigAsistencia(accion, 1, 0, idAux)
+                        ElseIf permisoActual = "2" Then
+                            'Permiso a MODIFICAR asistencia.
+                            bdd2.UTConfigAsistencia(accion, 0, 1, idAux)
                         End If
 
                         'Usu()s 23,24
@@ -1566,6 +1588,12 @@ Public Class formUsuarios
             Else
                 Me.opCfgComunicacionAbm.Checked = False
             End If
+
+            'PERMISOS A CONFIGURACION DE asistencia
+            bdd.TMyPermiso(usuarioCodSelect, 1, 11)
+            Me.opAsistenciaCfgVer.Checked = bdd.DTSql.Rows.Count > 0
+            bdd.TMyPermiso(usuarioCodSelect, 2, 11)
+            Me.opAsistenciaCfgAbm.Checked = bdd.DTSql.Rows.Count > 0
 
 
             'PERMISOS A USUARIOS

@@ -23,6 +23,7 @@ Partial Class frmRegistradores
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.AccionesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmNuevo = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tsmEditar = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmGrabar = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmCancelar = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmBorrar = New System.Windows.Forms.ToolStripMenuItem()
@@ -47,6 +48,7 @@ Partial Class frmRegistradores
         Me.lvRegistradores = New DevComponents.DotNetBar.Controls.ListViewEx()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.cmNuevo = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmEditar = New System.Windows.Forms.ToolStripMenuItem()
         Me.cmGrabar = New System.Windows.Forms.ToolStripMenuItem()
         Me.cmCancelar = New System.Windows.Forms.ToolStripMenuItem()
         Me.cmBorrar = New System.Windows.Forms.ToolStripMenuItem()
@@ -93,7 +95,7 @@ Partial Class frmRegistradores
         '
         'AccionesToolStripMenuItem
         '
-        Me.AccionesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmNuevo, Me.tsmGrabar, Me.tsmCancelar, Me.tsmBorrar, Me.ToolStripMenuItem2, Me.SalirToolStripMenuItem})
+        Me.AccionesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmNuevo, Me.tsmEditar, Me.tsmGrabar, Me.tsmCancelar, Me.tsmBorrar, Me.ToolStripMenuItem2, Me.SalirToolStripMenuItem})
         Me.AccionesToolStripMenuItem.Name = "AccionesToolStripMenuItem"
         Me.AccionesToolStripMenuItem.Text = "Acciones"
         '
@@ -101,6 +103,11 @@ Partial Class frmRegistradores
         '
         Me.tsmNuevo.Name = "tsmNuevo"
         Me.tsmNuevo.Text = "Nuevo"
+        '
+        'tsmEditar
+        '
+        Me.tsmEditar.Name = "tsmEditar"
+        Me.tsmEditar.Text = "Editar"
         '
         'tsmGrabar
         '
@@ -227,7 +234,7 @@ Partial Class frmRegistradores
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.cmNuevo, Me.cmGrabar, Me.cmCancelar, Me.cmBorrar, Me.ToolStripMenuItem4, Me.SalirToolStripMenuItem1})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.cmNuevo, Me.cmEditar, Me.cmGrabar, Me.cmCancelar, Me.cmBorrar, Me.ToolStripMenuItem4, Me.SalirToolStripMenuItem1})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(150, 120)
         '
@@ -235,6 +242,11 @@ Partial Class frmRegistradores
         '
         Me.cmNuevo.Name = "cmNuevo"
         Me.cmNuevo.Text = "Nuevo"
+        '
+        'cmEditar
+        '
+        Me.cmEditar.Name = "cmEditar"
+        Me.cmEditar.Text = "Editar"
         '
         'cmGrabar
         '

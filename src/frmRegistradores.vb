@@ -154,13 +154,10 @@ Public Class frmRegistradores
 
     Private Sub btnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click, tsmCancelar.Click, cmCancelar.Click
         Deshabilita()
-        ' Outside new mode, cancelling goes through the edit handler instead of clearing the
-        ' fields.
-        If zOperacion <> enum_tipo_operacion.tOPERACION_Novedad Then
-            Call btnEditar_Click(Nothing, Nothing)
-        Else
-            Call LimpiaForm(Me)
-        End If
+        ' Cancelling discards the changes in every mode: the fields are cleared and the next save
+        ' inserts.
+        zOperacion = enum_tipo_operacion.tOPERACION_Novedad
+        Call LimpiaForm(Me)
     End Sub
 
     Private Sub btnSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalir.Click, SalirToolStripMenuItem.Click, SalirToolStripMenuItem1.Click
@@ -319,8 +316,8 @@ Public Class frmRegistradores
         lvRegistradores.Items(Ind).SubItems(5).Text = bd.regTcp
         lvRegistradores.Items(Ind).SubItems(6).Text = bd.regIP
         lvRegistradores.Items(Ind).SubItems(7).Text = CStr(bd.regVelocidad)
-        ' Rows at even indices (0, 2, 4...) get a black background and odd ones get white.
-        lvRegistradores.Items(Ind).BackColor = If(Ind Mod 2 = 0, Color.Black, Color.White)
+        ' Rows at even indices (0, 2, 4...) get a light gray background and odd ones get white.
+        lvRegistradores.Items(Ind).BackColor = If(Ind Mod 2 = 0, Color.LightGray, Color.White)
 
         lvRegistradores.Focus()
     End Sub
@@ -380,16 +377,16 @@ Public Class frmRegistradores
     ''' Carga la información del registrador seleccionado
     ''' e inhibe los controles de acuerdo a la necesidades.
     ''' </summary>
-    Private Sub btnEditar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEditar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmEditar.Click, cmEditar.Click
         If lvRegistradores.SelectedItems.Count = 0 Then
             RadMessageBox.Show("Debe elegir un registrador para editar.")
             Exit Sub
         End If
-        Call Edicion()
         zOperacion = enum_tipo_operacion.tOPERACION_Modificacion
         ' Si hay elementos seleccionados se pinta la información del 
-        ' primero de esos elementos.
+        ' primero de esos elementos, antes de que Edicion borre la selección.
         Call MuestraDatosRegistrador()
+        Call Edicion()
     End Sub
 
     Private Sub btnClonar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -397,9 +394,10 @@ Public Class frmRegistradores
             RadMessageBox.Show("Debe elegir un registrador para clonar.")
             Exit Sub
         End If
-        zOperacion = enum_tipo_operacion.tOPERACION_Clonacion
         Call MuestraDatosRegistrador()
         Call btnEditar_Click(sender, e)
+        ' After btnEditar_Click, which sets modification, so the save inserts a copy.
+        zOperacion = enum_tipo_operacion.tOPERACION_Clonacion
         Call txtDato.Focus()
     End Sub
 

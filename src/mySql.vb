@@ -147,6 +147,10 @@ Public Class mySql
         GrabaPermiso(usuario, 10, puedever, puedewrite, accion)
     End Sub
 
+    Public Sub UTConfigAsistencia(accion As String, puedever As Integer, puedewrite As Integer, usuario As Integer)
+        GrabaPermiso(usuario, 11, puedever, puedewrite, accion)
+    End Sub
+
     ' En los ...Ver el primer numero es el de modificar y el segundo el de ver; en los ...Write, al reves.
     Public Sub UTNovedadAEmpVer(puedewrite As Integer, puedever As Integer, usuario As Integer, otorgante As Integer)
         GrabaPermiso(usuario, 12, puedever, puedewrite, Nothing, otorgante)

@@ -44,6 +44,7 @@ Public Class RegistradoresTests
                            Assert.Equal(reg.regDescripcion, fila.SubItems(2).Text)
                            Assert.Equal(reg.regModelo, fila.SubItems(3).Text)
                            Assert.Equal(reg.regIP, fila.SubItems(6).Text)
+                           Assert.NotEqual(fila.ForeColor.ToArgb(), fila.BackColor.ToArgb())
                        Next
                        Assert.Equal(msgBW, Guardados(numeros(1)).Single().regModelo)
                        Assert.Equal("10.0.0.1", Guardados(numeros(0)).Single().regIP)
@@ -106,6 +107,21 @@ Public Class RegistradoresTests
                        Assert.Equal(descripcion, reg.regDescripcion)
                        Assert.Equal("10.0.2.99", f.lvRegistradores.Items(0).SubItems(6).Text)
                        Assert.Equal(1, f.lvRegistradores.Items.Count)
+
+                       ' The Editar menu loads the chosen row too; cancelling discards the change
+                       ' and the next new one is inserted.
+                       f.lvRegistradores.Items(0).Selected = True
+                       Pulsar(f.tsmEditar)
+                       Assert.Equal(id.ToString(), f.txtID.Text)
+                       Assert.Equal("10.0.2.99", f.txtIP.Text)
+                       f.txtIP.Text = "10.0.2.50"
+                       Pulsar(f.btnCancelar)
+                       Assert.Equal("", f.txtIP.Text)
+                       Assert.Equal("10.0.2.99", Guardados(numero).Single().regIP)
+                       Llenar(f, Unico("Otra"), NumeroUnico(), msgBW, "10.0.2.2")
+                       Pulsar(f.btnGrabar)
+                       Assert.Equal(2, f.lvRegistradores.Items.Count)
+                       Assert.Equal("10.0.2.99", Guardados(numero).Single().regIP)
                    End Sub)
     End Sub
 

@@ -8,8 +8,8 @@ Public Class UsuariosTests
     End Function
 
     ''' <summary>
-    ''' Creates a user through the screen with "Ver" on registros, "ABM" on registradores and no
-    ''' choice on personas (or as elegir sets the grid), and returns its login.
+    ''' Creates a user through the screen with "Ver" on registros, "ABM" on registradores and on
+    ''' asistencia and no choice on personas (or as elegir sets the grid), and returns its login.
     ''' </summary>
     Friend Shared Function CrearUsuario(f As formUsuarios, nombre As String, clave As String, Optional elegir As Action(Of formUsuarios) = Nothing) As String
         Dim login = Unico("l")
@@ -24,6 +24,7 @@ Public Class UsuariosTests
             f.opRegistradoresAbm.Checked = True
             f.opPersonasVer.Checked = False
             f.opPersonasAbm.Checked = False
+            f.opAsistenciaCfgAbm.Checked = True
         Else
             elegir(f)
         End If
@@ -98,6 +99,8 @@ Public Class UsuariosTests
                        Assert.True(f.opRegistradoresAbm.Checked)
                        Assert.False(f.opPersonasVer.Checked)
                        Assert.False(f.opPersonasAbm.Checked)
+                       Assert.False(f.opAsistenciaCfgVer.Checked)
+                       Assert.True(f.opAsistenciaCfgAbm.Checked)
                    End Sub)
     End Sub
 
