@@ -394,9 +394,9 @@ Public Class frmRegistradores
             RadMessageBox.Show("Debe elegir un registrador para clonar.")
             Exit Sub
         End If
-        Call MuestraDatosRegistrador()
+        ' btnEditar_Click loads the row and sets modification; clone mode is set after it, so the
+        ' save inserts a copy.
         Call btnEditar_Click(sender, e)
-        ' After btnEditar_Click, which sets modification, so the save inserts a copy.
         zOperacion = enum_tipo_operacion.tOPERACION_Clonacion
         Call txtDato.Focus()
     End Sub
