@@ -53,7 +53,6 @@ Public Class frmRegistradores
     End Sub
 
     Private Sub FormatoForm()
-        Dim vbs As Boolean = True
         lvRegistradores.Columns.Add("ID")
         lvRegistradores.Columns.Add("#")
         lvRegistradores.Columns.Add("Descripcion")
@@ -76,9 +75,7 @@ Public Class frmRegistradores
         ControlBoton(btnNuevo, "Escribe un nombre", tsmNuevo, cmNuevo)
 
         If Not basGlobal.gPermitirBorrar Then
-            ' vbs is True, so "vbs = False" is a comparison that passes False, and the delete
-            ' actions start disabled.
-            ControlBoton(btnBorrar, "No tienes permiso de borrar registros.", tsmBorrar, cmBorrar, vbs = False)
+            ControlBoton(btnBorrar, "No tienes permiso de borrar registros.", tsmBorrar, cmBorrar, False)
         Else
             ControlBoton(btnBorrar, "Borrar Registro ", tsmBorrar, cmBorrar)
         End If
@@ -178,7 +175,7 @@ Public Class frmRegistradores
             Exit Sub
         End If
         ' Definición de variables locales.
-        Dim Lista As New List(Of ClaseRegistradores.DatosRegistradores)
+        Dim Lista As List(Of ClaseRegistradores.DatosRegistradores)
         ' Carga el procedimiento de búsqueda
         Lista = ClaseRegistradores.BuscaRegistradores(cbBuscarPor.Text, txtDato.Text)
         ' Coloca los datos en el listView.
@@ -356,7 +353,7 @@ Public Class frmRegistradores
         cbModelo.Text = reg.regModelo
 
         cbTipoComunicacion.Text = reg.regTipoCOM
-        cbSerie.Text = CStr(reg.regPuertoCOM)
+        cbSerie.Text = reg.regPuertoCOM
         cbVelocidad.Text = CStr(reg.regVelocidad)
         txtArchivo.Text = reg.regArchivo
         chkActivo.Checked = reg.regActivo
