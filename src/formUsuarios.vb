@@ -2,9 +2,6 @@ Imports DevComponents.DotNetBar
 
 Public Class formUsuarios
     Dim accion As String = ""
-    Dim dtTempNP As DataTable
-    Private DTAux As DataTable
-    Private _codigoUsuario As String
     Private _nuevoAcceso As Boolean
     Private bdd As New mySql
     Private bdd2 As New mySql
@@ -172,9 +169,8 @@ Public Class formUsuarios
     Private Sub llenarLista()
 
         lvUsuarios.Items.Clear()
-        dtTempNP = bdd2.DTSql
 
-        For Each FilaTabla As DataRow In dtTempNP.Rows
+        For Each FilaTabla As DataRow In bdd2.DTSql.Rows
             Dim NewItem As New ListViewItem
 
             NewItem.Text = FilaTabla.Item("id")
@@ -185,7 +181,7 @@ Public Class formUsuarios
 
         Next
 
-        lvUsuarios.Enabled = True 'Fix project for DevComponents ListViewEx.
+        lvUsuarios.Enabled = True
 
     End Sub
 
@@ -576,8 +572,7 @@ Public Class formUsuarios
                     'Grabar en la BDD
                     Dim pass As String = Me.txtClave.Text
                     Dim nombre As String = Me.txtNombre.Text
-                    Dim timpl As TripleDES = New TripleDES(EncrDesencrKey)
-                    Dim encriptado = timpl.encrypt(pass, "XXXXXXXX")
+                    Dim encriptado = New TripleDES(EncrDesencrKey).encrypt(pass, "XXXXXXXX")
                     Dim apellido = Me.txtApellido.Text
                     Dim login = Me.txtLogin.Text
 
@@ -597,13 +592,11 @@ Public Class formUsuarios
                         'graba puede Ver el usuario cargador en todos los Tipos.
                         Dim puedever As Integer = 1
                         Dim puedewrite As Integer = 1
-                        Dim bol As Boolean = True
 
                         'cargar usuario que puede ver los tipos de acceso.
                         If bdd2.TUsuarios(puedever, puedewrite, idAux) Then
-                            Me.DTAux = Me.bdd2.DTSql
-                            For Each FilaTabla As DataRow In Me.DTAux.Rows
-                                bol = bdd2.DealerUsuarios(frmPrincipal._logCodigoUsuario, idAux, puedever, puedewrite, FilaTabla(0), frmPrincipal._userLogNum)
+                            For Each FilaTabla As DataRow In bdd2.DTSql.Rows
+                                bdd2.DealerUsuarios(frmPrincipal._logCodigoUsuario, idAux, puedever, puedewrite, FilaTabla(0), frmPrincipal._userLogNum)
                             Next
                         End If
 
@@ -770,18 +763,8 @@ Public Class formUsuarios
 
 
                         'ACTUALIZAR PERMISOS PARA configuracion de comunicación.
-                        '**************************************************
-                        Dim puedeverComu As Integer
-
-                        If puedever = 2 Then
-                            puedeverComu = 2
-                        Else
-                            puedeverComu = puedewrite
-                        End If
-
-
                         accion = "insertUTCom"
-                        bdd2.UTConfigComunicacion(accion, puedeverComu, puedewrite, idAux)
+                        bdd2.UTConfigComunicacion(accion, puedever, puedewrite, idAux)
 
                         If permisoActual = "1" Then
                             'Permiso a ver comunicación.
@@ -1326,7 +1309,6 @@ Public Class formUsuarios
         ActivarPermisos()
 
         Dim codigoUsuario = lvUsuarios.Items(lvUsuarios.SelectedIndices(0)).SubItems(0).Text()
-        _codigoUsuario = codigoUsuario
         'grilla permisos ---->codigo usuario
         Me.txtId.Text = codigoUsuario
         Me.txtNombre.Text = lvUsuarios.Items(lvUsuarios.SelectedIndices(0)).SubItems(1).Text()
@@ -1337,11 +1319,8 @@ Public Class formUsuarios
             Me.btnBorrar.Enabled = False
 
             Dim dt As DataTable
-            Dim DSQLAux As New mySql
-            DSQLAux = bdd
-
-            DSQLAux.sqlTraerUsuarios(codigoUsuario)
-            dt = DSQLAux.DTSql
+            bdd.sqlTraerUsuarios(codigoUsuario)
+            dt = bdd.DTSql
 
             Me.txtLogin.Text = dt.Rows(0)("login")
             Me.txtClave.Text = New TripleDES(EncrDesencrKey).decrypt(dt.Rows(0)("pass"), "XXXXXXXX")
@@ -1350,96 +1329,94 @@ Public Class formUsuarios
             'Primero se desactivan todos.
             ' ''********************************************
             Dim usuariologCod = frmPrincipal._logCodigoUsuario
-
-            Dim usuarioCodSelect = codigoUsuario
             ' ''grilla permisos ---->codigo usuario
             ' ''Registros
-            bdd.TUpdateMyVerRegistros(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyVerRegistros(usuariologCod, codigoUsuario)
             Me.opRegistrosVER.Checked = False
-            bdd.TUpdateMyModifyRegistros(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyModifyRegistros(usuariologCod, codigoUsuario)
             Me.opRegistrosABM.Checked = False
 
             ' ''Registradores
-            bdd.TUpdateMyVerRegistradores(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyVerRegistradores(usuariologCod, codigoUsuario)
             Me.opRegistradoresVer.Checked = False
-            bdd.TUpdateMyModifyRegistradores(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyModifyRegistradores(usuariologCod, codigoUsuario)
             Me.opRegistradoresABM.Checked = False
 
             ' ''Personal
-            bdd.TUpdateMyVerPersonas(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyVerPersonas(usuariologCod, codigoUsuario)
             Me.opPersonasVer.Checked = False
-            bdd.TUpdateMyModifyPersonas(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyModifyPersonas(usuariologCod, codigoUsuario)
             Me.opPersonasABM.Checked = False
 
             ' ''Grupos
-            bdd.TUpdateMyVerGrupos(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyVerGrupos(usuariologCod, codigoUsuario)
             Me.opGruposVer.Checked = False
-            bdd.TUpdateMyModifyGrupos(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyModifyGrupos(usuariologCod, codigoUsuario)
             Me.opGruposABM.Checked = False
 
             'justificaciones
-            bdd.TUpdateMyVerJustificaciones(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyVerJustificaciones(usuariologCod, codigoUsuario)
             Me.opJustificacionesVer.Checked = False
-            bdd.TUpdateMyModifyJustificaciones(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyModifyJustificaciones(usuariologCod, codigoUsuario)
             Me.opJustificacionesABM.Checked = False
 
             'categorias
-            bdd.TUpdateMyVerCategorias(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyVerCategorias(usuariologCod, codigoUsuario)
             Me.opCategoriasVer.Checked = False
-            bdd.TUpdateMyModifyCategorias(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyModifyCategorias(usuariologCod, codigoUsuario)
             Me.opCategoriasAbm.Checked = False
 
             ' ''Horarios
-            bdd.TUpdateMyVerHorarios(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyVerHorarios(usuariologCod, codigoUsuario)
             Me.opHorariosVer.Checked = False
-            bdd.TUpdateMyModifyHorarios(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyModifyHorarios(usuariologCod, codigoUsuario)
             Me.opHorariosAbm.Checked = False
 
             ' ''Feriados
-            bdd.TUpdateMyVerFeriados(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyVerFeriados(usuariologCod, codigoUsuario)
             Me.opFeriadosVer.Checked = False
-            bdd.TUpdateMyModifyFeriados(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyModifyFeriados(usuariologCod, codigoUsuario)
             Me.opFeriadosAbm.Checked = False
 
             'Co. Co.
-            bdd.TUpdateMyVerComunicacion(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyVerComunicacion(usuariologCod, codigoUsuario)
             Me.opComunicacionCfgVer.Checked = False
-            bdd.TUpdateMyModifyComunicacion(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyModifyComunicacion(usuariologCod, codigoUsuario)
 
             ' ''Usuarios
-            bdd.TUpdateMyVerUsuario(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyVerUsuario(usuariologCod, codigoUsuario)
             Me.opUsuariosVer.Checked = False
-            bdd.TUpdateMyModifyUsuario(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyModifyUsuario(usuariologCod, codigoUsuario)
             Me.opUsuariosABM.Checked = False
 
             'novedades: 11
-            bdd.UUpdateMyVerNovedadPorEmpleado(usuariologCod, usuarioCodSelect)
+            bdd.UUpdateMyVerNovedadPorEmpleado(usuariologCod, codigoUsuario)
             Me.opNovedadesVer.Checked = False
-            bdd.UUpdateMyModifyNovedadPorEmpleado(usuariologCod, usuarioCodSelect)
+            bdd.UUpdateMyModifyNovedadPorEmpleado(usuariologCod, codigoUsuario)
             Me.opNovedadesAbm.Checked = False
 
             'fichadas manuales: 12
-            bdd.UUpdateMyVerNovedadEmpleadoDia(usuariologCod, usuarioCodSelect)
+            bdd.UUpdateMyVerNovedadEmpleadoDia(usuariologCod, codigoUsuario)
             Me.opMMDFichadasVer.Checked = False
-            bdd.UUpdateMyModifyNovedadEmpleadoDie(usuariologCod, usuarioCodSelect)
+            bdd.UUpdateMyModifyNovedadEmpleadoDie(usuariologCod, codigoUsuario)
             Me.opMMDFichadasAbm.Checked = False
 
             'horario: 13
-            bdd.UUpdateMyVerHorarioEmpleados(usuariologCod, usuarioCodSelect)
+            bdd.UUpdateMyVerHorarioEmpleados(usuariologCod, codigoUsuario)
             Me.opMMDHorarioVer.Checked = False
-            bdd.UUpdateMyModifyHorariolEmpleado(usuariologCod, usuarioCodSelect)
+            bdd.UUpdateMyModifyHorariolEmpleado(usuariologCod, codigoUsuario)
             Me.opMMDHorarioAbm.Checked = False
 
             'justificaciones: 14
-            bdd.TUpdateMyVerJustificacionesPorEmpleado(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyVerJustificacionesPorEmpleado(usuariologCod, codigoUsuario)
             Me.opMMDJustificacionesVer.Checked = False
-            bdd.TUpdateMyModifyJustificacionesPorEmpleado(usuariologCod, usuarioCodSelect)
+            bdd.TUpdateMyModifyJustificacionesPorEmpleado(usuariologCod, codigoUsuario)
             Me.opMMDJustificacionesAbm.Checked = False
 
             'otros campos: 15
-            bdd.UUpdateMyVerVariables(usuariologCod, usuarioCodSelect)
+            bdd.UUpdateMyVerVariables(usuariologCod, codigoUsuario)
             Me.opMMDOtrosVer.Checked = False
-            bdd.UUpdateMyModifyVariables(usuariologCod, usuarioCodSelect)
+            bdd.UUpdateMyModifyVariables(usuariologCod, codigoUsuario)
             Me.opMMDOtrosAbm.Checked = False
 
             ' ''*****************************************************
@@ -1448,14 +1425,14 @@ Public Class formUsuarios
             '************************************************
 
             'PERMISOS A REGISTROS(es).
-            bdd.TMyPermiso(usuarioCodSelect, 1, 1)
+            bdd.TMyPermiso(codigoUsuario, 1, 1)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opRegistrosVER.Checked = True
             Else
                 Me.opRegistrosVER.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(usuarioCodSelect, 2, 1)
+            bdd.TMyPermiso(codigoUsuario, 2, 1)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opRegistrosABM.Checked = True
             Else
@@ -1464,14 +1441,14 @@ Public Class formUsuarios
 
 
             'PERMISOS A REGISTRADOR(r).
-            bdd.TMyPermiso(usuarioCodSelect, 1, 2)
+            bdd.TMyPermiso(codigoUsuario, 1, 2)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opRegistradoresVer.Checked = True
             Else
                 Me.opRegistradoresVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(usuarioCodSelect, 2, 2)
+            bdd.TMyPermiso(codigoUsuario, 2, 2)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opRegistradoresABM.Checked = True
             Else
@@ -1480,14 +1457,14 @@ Public Class formUsuarios
 
 
             'PERMISOS A PERSONAL(es).
-            bdd.TMyPermiso(usuarioCodSelect, 1, 3)
+            bdd.TMyPermiso(codigoUsuario, 1, 3)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opPersonasVer.Checked = True
             Else
                 Me.opPersonasVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(usuarioCodSelect, 2, 3)
+            bdd.TMyPermiso(codigoUsuario, 2, 3)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opPersonasABM.Checked = True
             Else
@@ -1496,14 +1473,14 @@ Public Class formUsuarios
 
 
             'PERMISOS A GRUPOS(s).
-            bdd.TMyPermiso(usuarioCodSelect, 1, 4)
+            bdd.TMyPermiso(codigoUsuario, 1, 4)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opGruposVer.Checked = True
             Else
                 Me.opGruposVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(usuarioCodSelect, 2, 4)
+            bdd.TMyPermiso(codigoUsuario, 2, 4)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opGruposABM.Checked = True
             Else
@@ -1512,14 +1489,14 @@ Public Class formUsuarios
 
 
             'PERMISOS A JUSTIFICACIONES
-            bdd.TMyPermiso(usuarioCodSelect, 1, 5)
+            bdd.TMyPermiso(codigoUsuario, 1, 5)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opJustificacionesVer.Checked = True
             Else
                 Me.opJustificacionesVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(usuarioCodSelect, 2, 5)
+            bdd.TMyPermiso(codigoUsuario, 2, 5)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opJustificacionesABM.Checked = True
             Else
@@ -1528,14 +1505,14 @@ Public Class formUsuarios
 
 
             'Permisos a Categorias
-            bdd.TMyPermiso(usuarioCodSelect, 1, 6)
+            bdd.TMyPermiso(codigoUsuario, 1, 6)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opCategoriasVer.Checked = True
             Else
                 Me.opCategoriasVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(usuarioCodSelect, 2, 6)
+            bdd.TMyPermiso(codigoUsuario, 2, 6)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opCategoriasAbm.Checked = True
             Else
@@ -1543,14 +1520,14 @@ Public Class formUsuarios
             End If
 
             'PERMISOS A HORARIO.
-            bdd.TMyPermiso(usuarioCodSelect, 1, 7)
+            bdd.TMyPermiso(codigoUsuario, 1, 7)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opHorariosVer.Checked = True
             Else
                 Me.opHorariosVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(usuarioCodSelect, 2, 7)
+            bdd.TMyPermiso(codigoUsuario, 2, 7)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opHorariosAbm.Checked = True
             Else
@@ -1559,14 +1536,14 @@ Public Class formUsuarios
 
 
             'PERMISOS A FERIADO
-            bdd.TMyPermiso(usuarioCodSelect, 1, 8)
+            bdd.TMyPermiso(codigoUsuario, 1, 8)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opFeriadosVer.Checked = True
             Else
                 Me.opFeriadosVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(usuarioCodSelect, 2, 8)
+            bdd.TMyPermiso(codigoUsuario, 2, 8)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opFeriadosAbm.Checked = True
             Else
@@ -1575,14 +1552,14 @@ Public Class formUsuarios
 
 
             'PERMISOS A CONFIGURACION DE comunicacion
-            bdd.TMyPermiso(usuarioCodSelect, 1, 10)
+            bdd.TMyPermiso(codigoUsuario, 1, 10)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opComunicacionCfgVer.Checked = True
             Else
                 Me.opComunicacionCfgVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(usuarioCodSelect, 2, 10)
+            bdd.TMyPermiso(codigoUsuario, 2, 10)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opCfgComunicacionAbm.Checked = True
             Else
@@ -1590,21 +1567,21 @@ Public Class formUsuarios
             End If
 
             'PERMISOS A CONFIGURACION DE asistencia
-            bdd.TMyPermiso(usuarioCodSelect, 1, 11)
+            bdd.TMyPermiso(codigoUsuario, 1, 11)
             Me.opAsistenciaCfgVer.Checked = bdd.DTSql.Rows.Count > 0
-            bdd.TMyPermiso(usuarioCodSelect, 2, 11)
+            bdd.TMyPermiso(codigoUsuario, 2, 11)
             Me.opAsistenciaCfgAbm.Checked = bdd.DTSql.Rows.Count > 0
 
 
             'PERMISOS A USUARIOS
-            bdd.TMyPermiso(usuarioCodSelect, 1, 9)
+            bdd.TMyPermiso(codigoUsuario, 1, 9)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opUsuariosVer.Checked = True
             Else
                 Me.opUsuariosVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(usuarioCodSelect, 2, 9)
+            bdd.TMyPermiso(codigoUsuario, 2, 9)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opUsuariosABM.Checked = True
             Else
@@ -1613,14 +1590,14 @@ Public Class formUsuarios
 
 
             'PERMISOS A NOVEDADES
-            bdd.TMyPermiso(_codigoUsuario, 1, 12)
+            bdd.TMyPermiso(codigoUsuario, 1, 12)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opNovedadesVer.Checked = True
             Else
                 Me.opNovedadesVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(_codigoUsuario, 2, 12)
+            bdd.TMyPermiso(codigoUsuario, 2, 12)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opNovedadesAbm.Checked = True
             Else
@@ -1629,14 +1606,14 @@ Public Class formUsuarios
 
 
             'PERMISOS A FICHADAS MANUALES 27-28
-            bdd.TMyPermiso(_codigoUsuario, 1, 13)
+            bdd.TMyPermiso(codigoUsuario, 1, 13)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opMMDFichadasVer.Checked = True
             Else
                 Me.opMMDFichadasVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(_codigoUsuario, 2, 13)
+            bdd.TMyPermiso(codigoUsuario, 2, 13)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opMMDFichadasAbm.Checked = True
             Else
@@ -1645,14 +1622,14 @@ Public Class formUsuarios
 
 
             'PERMISOS A HORARIO
-            bdd.TMyPermiso(_codigoUsuario, 1, 14)
+            bdd.TMyPermiso(codigoUsuario, 1, 14)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opMMDHorarioVer.Checked = True
             Else
                 Me.opMMDHorarioVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(_codigoUsuario, 2, 14)
+            bdd.TMyPermiso(codigoUsuario, 2, 14)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opMMDHorarioAbm.Checked = True
             Else
@@ -1661,14 +1638,14 @@ Public Class formUsuarios
 
 
             'PERMISOS a Justificaciones
-            bdd.TMyPermiso(_codigoUsuario, 1, 15)
+            bdd.TMyPermiso(codigoUsuario, 1, 15)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opMMDJustificacionesVer.Checked = True
             Else
                 Me.opMMDJustificacionesVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(_codigoUsuario, 2, 15)
+            bdd.TMyPermiso(codigoUsuario, 2, 15)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opMMDJustificacionesAbm.Checked = True
             Else
@@ -1677,14 +1654,14 @@ Public Class formUsuarios
 
 
             'PERMISOS A OTROS CAMPOS
-            bdd.TMyPermiso(_codigoUsuario, 1, 16)
+            bdd.TMyPermiso(codigoUsuario, 1, 16)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opMMDOtrosVer.Checked = True
             Else
                 Me.opMMDOtrosVer.Checked = False
             End If
             '__________________________
-            bdd.TMyPermiso(_codigoUsuario, 2, 16)
+            bdd.TMyPermiso(codigoUsuario, 2, 16)
             If bdd.DTSql.Rows.Count > 0 Then
                 Me.opMMDOtrosAbm.Checked = True
             Else

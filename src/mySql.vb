@@ -71,11 +71,10 @@ Public Class mySql
     ''' <summary>
     ''' Da al usuario el permiso sobre el proceso, otorgado por codigoLog y revisado por numLog.
     ''' </summary>
-    Public Function DealerUsuarios(codigoLog As Integer, usuario As Integer, puedever As Integer, puedewrite As Integer,
-                                   proceso As Integer, numLog As Integer) As Boolean
+    Public Sub DealerUsuarios(codigoLog As Integer, usuario As Integer, puedever As Integer, puedewrite As Integer,
+                              proceso As Integer, numLog As Integer)
         GrabaPermiso(usuario, proceso, puedever, puedewrite, Nothing, codigoLog, numLog)
-        Return True
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Filas en DTSql si el usuario tiene el permiso de tipo 1 (ver) o 2 (modificar) en el proceso.
