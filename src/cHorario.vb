@@ -13,7 +13,7 @@ Public Class cHorario
     Public TolS1 As Int32
     Public TolS2 As Int32
 
-    Public PausaDdescontar As String
+    Public PausaDescontar As String
     Public PausaPagaExtras As String
 
     Public Jornadas As List(Of cJornada)

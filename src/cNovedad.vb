@@ -18,7 +18,7 @@ Public Class cNovedad
     Public Anormalidad As Int32
     Public FeriadoPagaNormales As String
     Public FeriadoPagaExtras As String
-    Public FeraidoCruzaDia As String
+    Public FeriadoCruzaDia As String
 
     Public Operacion As Int32
     Public Cambio As Boolean

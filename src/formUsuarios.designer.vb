@@ -28,7 +28,7 @@ Partial Class formUsuarios
         Me.CancelarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmBaja = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.SallirToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalirToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStrip4 = New System.Windows.Forms.ToolStrip()
         Me.btnNuevo = New System.Windows.Forms.ToolStripButton()
         Me.btnGrabar = New System.Windows.Forms.ToolStripButton()
@@ -147,7 +147,7 @@ Partial Class formUsuarios
         '
         'AccionesToolStripMenuItem
         '
-        Me.AccionesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmNuevo, Me.tsmEditar, Me.tsmGrabar, Me.CancelarToolStripMenuItem, Me.tsmBaja, Me.ToolStripMenuItem2, Me.SallirToolStripMenuItem})
+        Me.AccionesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmNuevo, Me.tsmEditar, Me.tsmGrabar, Me.CancelarToolStripMenuItem, Me.tsmBaja, Me.ToolStripMenuItem2, Me.SalirToolStripMenuItem})
         Me.AccionesToolStripMenuItem.Name = "AccionesToolStripMenuItem"
         Me.AccionesToolStripMenuItem.Text = "Acciones"
         '
@@ -180,10 +180,10 @@ Partial Class formUsuarios
         '
         Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
         '
-        'SallirToolStripMenuItem
+        'SalirToolStripMenuItem
         '
-        Me.SallirToolStripMenuItem.Name = "SallirToolStripMenuItem"
-        Me.SallirToolStripMenuItem.Text = "Salir"
+        Me.SalirToolStripMenuItem.Name = "SalirToolStripMenuItem"
+        Me.SalirToolStripMenuItem.Text = "Salir"
         '
         'ToolStrip4
         '
@@ -1044,7 +1044,7 @@ Partial Class formUsuarios
     Friend WithEvents SeleccionarTodosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SeleccionarNingunoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SallirToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalirToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents NuevoUsuarioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BorrarUsuarioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -894,7 +894,7 @@ Public Class formUsuarios
     End Sub
 
 
-    Private Sub btnSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalir.Click, SallirToolStripMenuItem.Click
+    Private Sub btnSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalir.Click, SalirToolStripMenuItem.Click
         frmPrincipal.listado = Nothing
         frmPrincipal.Label1.Text = ""
         Me.Close()
@@ -1398,13 +1398,13 @@ Public Class formUsuarios
             'fichadas manuales: 12
             bdd.UUpdateMyVerNovedadEmpleadoDia(usuariologCod, codigoUsuario)
             Me.opMMDFichadasVer.Checked = False
-            bdd.UUpdateMyModifyNovedadEmpleadoDie(usuariologCod, codigoUsuario)
+            bdd.UUpdateMyModifyNovedadEmpleadoDia(usuariologCod, codigoUsuario)
             Me.opMMDFichadasAbm.Checked = False
 
             'horario: 13
             bdd.UUpdateMyVerHorarioEmpleados(usuariologCod, codigoUsuario)
             Me.opMMDHorarioVer.Checked = False
-            bdd.UUpdateMyModifyHorariolEmpleado(usuariologCod, codigoUsuario)
+            bdd.UUpdateMyModifyHorarioEmpleado(usuariologCod, codigoUsuario)
             Me.opMMDHorarioAbm.Checked = False
 
             'justificaciones: 14

@@ -285,7 +285,7 @@ Public Class mySql
         Revisa(usuarioLog, usuarioSel, 1, 13)
     End Sub
 
-    Public Sub UUpdateMyModifyNovedadEmpleadoDie(usuarioLog As Integer, usuarioSel As Integer)
+    Public Sub UUpdateMyModifyNovedadEmpleadoDia(usuarioLog As Integer, usuarioSel As Integer)
         Revisa(usuarioLog, usuarioSel, 2, 13)
     End Sub
 
@@ -293,7 +293,7 @@ Public Class mySql
         Revisa(usuarioLog, usuarioSel, 1, 14)
     End Sub
 
-    Public Sub UUpdateMyModifyHorariolEmpleado(usuarioLog As Integer, usuarioSel As Integer)
+    Public Sub UUpdateMyModifyHorarioEmpleado(usuarioLog As Integer, usuarioSel As Integer)
         Revisa(usuarioLog, usuarioSel, 2, 14)
     End Sub
 
